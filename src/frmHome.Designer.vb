@@ -1,0 +1,55 @@
+Partial Class frmHome
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents picHeader As System.Windows.Forms.PictureBox
+    Friend WithEvents lblHelp As System.Windows.Forms.Label
+    Friend WithEvents picHelp As System.Windows.Forms.PictureBox
+    Friend WithEvents picSettingsIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents lblSettings As System.Windows.Forms.Label
+    Friend WithEvents picButtonbar As System.Windows.Forms.PictureBox
+    Friend WithEvents lblAppTitle As System.Windows.Forms.Label
+    Friend WithEvents btnMinimize As System.Windows.Forms.Button
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents lblFS As System.Windows.Forms.Label
+    Friend WithEvents lblWK As System.Windows.Forms.Label
+    Friend WithEvents picTALLENEXLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents btnContentGuide As System.Windows.Forms.Button
+    Friend WithEvents btnRevisionHistory As System.Windows.Forms.Button
+    Friend WithEvents pnlInfo As System.Windows.Forms.Panel
+    Friend WithEvents lblInfoDesc As System.Windows.Forms.Label
+    Friend WithEvents lblInfoHeading As System.Windows.Forms.Label
+    Friend WithEvents picGreenIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlSidebarRevisionHistory As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents LinkLabelStepsForContentPrep As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents LinkLabel8 As System.Windows.Forms.LinkLabel
+    Friend WithEvents pnlHome As System.Windows.Forms.Panel
+    Friend WithEvents wbHome As System.Windows.Forms.WebBrowser
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents pnlSidebarHome As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+    Friend WithEvents lnkDocToolsReleaseNotes As System.Windows.Forms.LinkLabel
+    Friend WithEvents StripStatusVersion As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StripStatusCheckUpdate As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents pnlRevisionHistory As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtConvertDesc As System.Windows.Forms.TextBox
+    Friend WithEvents picCheckforVersion As System.Windows.Forms.PictureBox
+    Friend WithEvents cboLOB As System.Windows.Forms.ComboBox
+    Friend WithEvents dudYear As System.Windows.Forms.DomainUpDown
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents dudMonth As System.Windows.Forms.DomainUpDown
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtRevLevel As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lblFilename As System.Windows.Forms.Label
+End Class
