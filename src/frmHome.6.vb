@@ -281,9 +281,6 @@ Partial Public Class frmHome
         TreeView1.SelectedNode = TreeView1.Nodes(2)
     End Sub
 
-    Private Sub lblSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblSettings.Click
-    End Sub
-
     Private Sub btnCreateCE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreateCE.Click
 
        
