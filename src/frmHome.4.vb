@@ -118,10 +118,9 @@ Partial Public Class frmHome
         LOB = cboLOB.Text
         RevLevel = txtRevLevel.Text
         ' The quotes keep the month and year together as one command-line argument. For example,
-        ' "March" and "2013" become "March 2013" with the quote marks included. The values come
-        ' from RelMonth and RelYear, which only the spinner SelectedItemChanged handlers set, not
-        ' from dudMonth.Text.
-        PubDate = """" & RelMonth & " " & RelYear & """"
+        ' "March" and "2013" become "March 2013" with the quote marks included. The values are the
+        ' month and year that the spinners show.
+        PubDate = """" & dudMonth.Text & " " & dudYear.Text & """"
         RevMonth = dudMonth.Text
         RevYear = dudYear.Text
 
@@ -130,19 +129,21 @@ Partial Public Class frmHome
         modRevHist.OutLoc = My.Settings.PathToOutput
 
         ' --- Field verification --- '
-        If cboLOB.Text = "Select a Line of Business..." Then
+        ' A field is missing while it shows its prompt, or nothing: on a first start the Revision
+        ' History button restores the saved values, which are empty.
+        If cboLOB.Text = "Select a Line of Business..." Or cboLOB.Text = "" Then
             MsgBox("You must select a valid Line of Business", MsgBoxStyle.Exclamation, "Cannot create file - Line of Business required.")
             cboLOB.Focus()
             Exit Sub
-        ElseIf txtRevLevel.Text = "(Ex. 2012.4.4)" Then
+        ElseIf txtRevLevel.Text = "(Ex. 2012.4.4)" Or txtRevLevel.Text = "" Then
             MsgBox("You must enter a Revision Level", MsgBoxStyle.Exclamation, "Cannot create file - Revision Level required.")
             txtRevLevel.Focus()
             Exit Sub
-        ElseIf dudMonth.Text = "Select Month" Then
+        ElseIf dudMonth.Text = "Select Month" Or dudMonth.Text = "" Then
             MsgBox("You must select a month", MsgBoxStyle.Exclamation, "Cannot create file - Release Month required.")
             dudMonth.Focus()
             Exit Sub
-        ElseIf dudYear.Text = "Select Year" Then
+        ElseIf dudYear.Text = "Select Year" Or dudYear.Text = "" Then
             MsgBox("You must select a year", MsgBoxStyle.Exclamation, "Cannot create file - Release Year required.")
             dudYear.Focus()
             Exit Sub
@@ -192,9 +193,10 @@ L0:
 
         Dim RevHistApp = New System.Diagnostics.Process()
         ' Arguments are joined with single spaces in a fixed order: LOB, RevLevel, PubDate,
-        ' PrevLoc, NewLoc, OutLoc. Only PubDate is quoted, so the line of business and the three
-        ' paths must not contain spaces or they split into extra arguments.
-        Dim RevHistExec = New ProcessStartInfo(ExecFile, LOB + " " + RevLevel + " " + PubDate + " " + PrevLoc + " " + NewLoc + " " + OutLoc)
+        ' PrevLoc, NewLoc, OutLoc. PubDate and the three paths are quoted, so each passes as one
+        ' argument with its backslashes kept (Mono drops a backslash outside quotes); a line of
+        ' business with spaces splits into extra arguments.
+        Dim RevHistExec = New ProcessStartInfo(ExecFile, LOB + " " + RevLevel + " " + PubDate + " """ + PrevLoc + """ """ + NewLoc + """ """ + OutLoc + """")
         RevHistApp.StartInfo = RevHistExec
         ' Setting this after the assignment still takes effect, because StartInfo refers to this
         ' same ProcessStartInfo object.

@@ -7,5 +7,6 @@ dotnet build "$root/tests/QuaroNex.Tests" -c Release
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 # The tests keep their settings, registry and C:\ folders in a folder of their own.
 work=$(mktemp -d)
+trap 'rm -rf "$work"' EXIT
 cd "$work"
 HOME="$work" MONO_IOMAP=all mono "$runner" "$root/tests/QuaroNex.Tests/bin/Release/net48/QuaroNex.Tests.dll"

@@ -13,6 +13,7 @@ Public Class StartTests
     <Fact>
     Public Sub TheProgramOpensOnTheHomePanel()
         UI.Run(Sub()
+                   My.Forms.frmHome = Nothing
                    Dim home As Form = New StartedApplication().CreateMainForm()
                    home.Show()
                    Application.DoEvents()

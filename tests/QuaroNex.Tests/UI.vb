@@ -48,4 +48,55 @@ Friend Module UI
             Thread.Sleep(10)
         Loop
     End Sub
+
+    ''' <summary>
+    ''' Runs the body and answers each message box that opens meanwhile; gives back their captions.
+    ''' </summary>
+    Function AnswerMessageBoxes(ByVal answer As DialogResult, ByVal body As Action) As List(Of String)
+        Dim captions As New List(Of String)
+        Dim answered As New HashSet(Of Form)
+        Using watcher As New System.Windows.Forms.Timer With {.Interval = 50}
+            AddHandler watcher.Tick, Sub()
+                                         For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                             If box.GetType().Name = "MessageBoxForm" AndAlso answered.Add(box) Then
+                                                 captions.Add(box.Text)
+                                                 box.DialogResult = answer
+                                             End If
+                                         Next
+                                     End Sub
+            watcher.Start()
+            body()
+        End Using
+        Return captions
+    End Function
+
+    ''' <summary>A new, empty folder.</summary>
+    Function NewFolder() As String
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "QuaroNex.Tests", Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
+    ''' <summary>Writes the files below the folder, each given as its path below the folder and its text.</summary>
+    Sub Lay(ByVal folder As String, ParamArray ByVal files As String())
+        IO.Directory.CreateDirectory(folder)
+        For i As Integer = 0 To files.Length - 1 Step 2
+            Dim file As String = IO.Path.Combine(folder, files(i))
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(file))
+            IO.File.WriteAllText(file, files(i + 1))
+        Next
+    End Sub
+
+    ''' <summary>Clicks a control that has no PerformClick, such as a label.</summary>
+    Sub Click(ByVal target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A new main window, shown, as the program's start leaves it.</summary>
+    Function Home() As frmHome
+        My.Forms.frmHome = Nothing
+        My.Forms.frmHome.Show()
+        Application.DoEvents()
+        Return My.Forms.frmHome
+    End Function
 End Module

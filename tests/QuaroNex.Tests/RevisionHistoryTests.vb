@@ -1,0 +1,73 @@
+Imports System.IO
+
+Public Class RevisionHistoryTests
+
+    Private Shared ReadOnly Tool As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RevisionHistory.exe")
+
+    <Fact>
+    Public Sub CreateWritesTheWorkbookOfTheChangedDocuments()
+        UI.Run(Sub()
+                   ' Quick Setup's folders are below the working folder under Mono.
+                   Environment.CurrentDirectory = UI.NewFolder()
+                   UI.Lay("C:/Bririzo_RevHst/PreviousRelease", "same.dita", "same", "changed.dita", "old", "deleted.dita", "gone")
+                   UI.Lay("C:/Bririzo_RevHst/NewBuild", "same.dita", "same", "changed.dita", "new", "topics/added.dita", "new", "twice.dita", "one", "twice.pdf", "one")
+                   UI.Lay("C:/Bririzo_RevHst/Output")
+                   ' A returning user: the month and year come back from the saved settings.
+                   My.Settings.Month = "March"
+                   My.Settings.Year = "2018"
+                   Dim main As frmHome = UI.Home()
+                   UI.Click(main.lblSettings)
+                   main.btnQuickSetup.PerformClick()
+                   My.Settings.PathToExecutable = Tool
+
+                   main.btnRevisionHistory.PerformClick()
+                   main.cboLOB.SelectedItem = "Commercial"
+                   main.txtRevLevel.Text = "2012.4.4"
+                   main.btnCreateRevisionHistory.PerformClick()
+                   UI.PumpUntil(Function() main.btnOpenSpreadsheet.Visible)
+
+                   Dim output As String = Path.GetFullPath("C:/Bririzo_RevHst/Output")
+                   Dim workbook As String = Path.Combine(output, "Expere Knowledge Base Document Revision History-Commercial Edition (2012.4.4).xls")
+                   Assert.Equal(workbook, Directory.GetFiles(output).Single())
+                   Dim lines As String() = File.ReadAllLines(workbook)
+                   Assert.Equal("[REQ Content]", lines(0))
+                   Assert.Equal("Document Display Name" & vbTab & "Document ID" & vbTab & "Release Date" & vbTab & "Jurisdiction" & vbTab & "Service Request" & vbTab & "File Type" & vbTab &
+                                "Type of Change" & vbTab & "Description" & vbTab & "Mandatory Change (Y/N)" & vbTab & "Effective Date" & vbTab &
+                                "Mandatory Change Description" & vbTab & "Non-Mandatory Change Description" & vbTab & "Reason for Change", lines(1))
+                   Dim rows = lines.Skip(2).Select(Function(l) l.Split(ControlChars.Tab)).ToList()
+                   Assert.Equal({"changed", "deleted", "added", "twice"}, rows.Select(Function(r) r(1)))
+                   Assert.Equal({"Modified", "Deleted", "Added", "Added"}, rows.Select(Function(r) r(6)))
+                   Assert.All(rows, Sub(r) Assert.Equal("March 2018", r(2)))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CreateStartsNothingWhileAFieldIsMissing()
+        UI.Run(Sub()
+                   Dim output As String = UI.NewFolder()
+                   My.Settings.PathToOutput = output
+                   Dim main As frmHome = UI.Home()
+                   main.btnRevisionHistory.PerformClick()
+                   Dim cases As New Dictionary(Of String, Action) From {
+                       {"Cannot create file - Line of Business required.", Sub() main.cboLOB.Text = "Select a Line of Business..."},
+                       {"Cannot create file - Revision Level required.", Sub() main.txtRevLevel.Text = "(Ex. 2012.4.4)"},
+                       {"Cannot create file - Release Month required.", Sub() main.dudMonth.Text = "Select Month"},
+                       {"Cannot create file - Release Year required.", Sub() main.dudYear.Text = "Select Year"},
+                       {"Cannot create file - Executable Path required.", Sub() My.Settings.PathToExecutable = ""}}
+                   For Each missing In cases
+                       main.cboLOB.Text = "Commercial"
+                       main.txtRevLevel.Text = "2012.4.4"
+                       main.dudMonth.Text = "March"
+                       main.dudYear.Text = "2018"
+                       My.Settings.PathToExecutable = Tool
+                       missing.Value.Invoke()
+                       Dim captions As List(Of String) = UI.AnswerMessageBoxes(DialogResult.OK, Sub() main.btnCreateRevisionHistory.PerformClick())
+                       Assert.Equal({missing.Key}, captions)
+                       Assert.False(main.pnlWait.Visible)
+                       Assert.False(main.BackgroundWorker1.IsBusy)
+                   Next
+                   Assert.Empty(Directory.GetFiles(output))
+               End Sub)
+    End Sub
+
+End Class
