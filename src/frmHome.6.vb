@@ -117,35 +117,13 @@ Partial Public Class frmHome
             txtOutLoc.Text = FolderBrowserDialog1.SelectedPath
             ' Saving right away keeps the chosen folder across sessions even if the workbook is
             ' never created.
-            My.Settings.PathToNewRepository = txtOutLoc.Text
+            My.Settings.PathToOutput = txtOutLoc.Text
             My.Settings.Save()
 
         End If
     End Sub
 
     Private Sub btnBrowsePrevLoc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowsePrevLoc.Click
-
-        With FolderBrowserDialog1
-            .Description = "Please select the location of the NEW repository."
-            .ShowNewFolderButton = True
-        End With
-
-        If txtNewLoc.Text = "" Then 'No value in the text field
-            FolderBrowserDialog1.SelectedPath = "C:\"  'C drive
-        Else
-            FolderBrowserDialog1.SelectedPath = txtPrevLoc.Text
-        End If
-
-        If FolderBrowserDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then 'A folder was selected
-
-            txtPrevLoc.Text = FolderBrowserDialog1.SelectedPath
-            My.Settings.PathToNewRepository = txtPrevLoc.Text
-            My.Settings.Save()
-        End If
-
-    End Sub
-
-    Private Sub btnBrowseNewLoc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseNewLoc.Click
 
         With FolderBrowserDialog1
             .Description = "Please select the location of the PREVIOUS repository."
@@ -155,13 +133,35 @@ Partial Public Class frmHome
         If txtPrevLoc.Text = "" Then 'No value in the text field
             FolderBrowserDialog1.SelectedPath = "C:\"  'C drive
         Else
+            FolderBrowserDialog1.SelectedPath = txtPrevLoc.Text
+        End If
+
+        If FolderBrowserDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then 'A folder was selected
+
+            txtPrevLoc.Text = FolderBrowserDialog1.SelectedPath
+            My.Settings.PathToPreviousRepository = txtPrevLoc.Text
+            My.Settings.Save()
+        End If
+
+    End Sub
+
+    Private Sub btnBrowseNewLoc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseNewLoc.Click
+
+        With FolderBrowserDialog1
+            .Description = "Please select the location of the NEW repository."
+            .ShowNewFolderButton = True
+        End With
+
+        If txtNewLoc.Text = "" Then 'No value in the text field
+            FolderBrowserDialog1.SelectedPath = "C:\"  'C drive
+        Else
             FolderBrowserDialog1.SelectedPath = txtNewLoc.Text
         End If
 
         If FolderBrowserDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then 'A folder was selected
 
             txtNewLoc.Text = FolderBrowserDialog1.SelectedPath
-            My.Settings.PathToPreviousRepository = txtNewLoc.Text
+            My.Settings.PathToNewRepository = txtNewLoc.Text
             My.Settings.Save()
 
         End If
@@ -825,7 +825,7 @@ ErrHand:
 
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
 
-        Dim ErrorLog As String = "C:\Expere_RevHst\ErrorLog.txt"
+        Dim ErrorLog As String = "C:\Bririzo_RevHst\ErrorLog.txt"
         ' The log is opened only when it exists, so Process.Start is never given a missing file.
         If Not File.Exists(ErrorLog) Then
             MsgBox("There is no Error Log to open.", , "Open Error Log")

@@ -919,7 +919,7 @@ Partial Class frmHome
         'lblSettingsHeading
         '
         Me.lblSettingsHeading.BackColor = System.Drawing.Color.CornflowerBlue
-        Me.lblSettingsHeading.Font = New System.Drawing.Font("Trebuchet MS", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSettingsHeading.Font = New System.Drawing.Font("Trebuchet MS", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSettingsHeading.ForeColor = System.Drawing.Color.White
         Me.lblSettingsHeading.Location = New System.Drawing.Point(3, 3)
         Me.lblSettingsHeading.Name = "lblSettingsHeading"
@@ -1079,9 +1079,9 @@ Partial Class frmHome
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(11, 11)
+        Me.Label11.Location = New System.Drawing.Point(11, 8)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(328, 52)
+        Me.Label11.Size = New System.Drawing.Size(328, 60)
         Me.Label11.Text = "Click below to populate all locations with the recommended folders." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "IMPORTANT: This will change all locations you have previously set."
         '
         'btnQuickSetup

@@ -1,0 +1,34 @@
+Public Class SettingsPanelTests
+
+    <Fact>
+    Public Sub QuickSetupSavesAndShowsTheRecommendedPaths()
+        UI.Run(Sub()
+                   Dim main As frmHome = UI.Home()
+                   UI.Click(main.lblSettings)
+                   Assert.True(main.pnlSettings.Visible)
+                   Assert.True(main.pnlSidebarSettings.Visible)
+                   Assert.True(main.pnlQuickSetup.Visible)
+
+                   main.btnQuickSetup.PerformClick()
+                   Assert.True(main.txtQuickSetupStatus.Visible)
+                   Dim saved As New Dictionary(Of String, TextBox) From {
+                       {"PathToPreviousRepository", main.txtPrevLoc}, {"PathToNewRepository", main.txtNewLoc},
+                       {"PathToOutput", main.txtOutLoc}, {"PathToExecutable", main.txtPathToExec},
+                       {"PathToCERepository", main.txtCEReposLoc}, {"PathToCEOutputLocation", main.txtCEOutputLoc},
+                       {"PathToCEExecutable", main.txtPathtoCEExec}}
+                   Dim expected As String() = {"C:\Bririzo_RevHst\PreviousRelease", "C:\Bririzo_RevHst\NewBuild", "C:\Bririzo_RevHst\Output",
+                                               "C:\Bririzo_RevHst\RevisionHistory.exe", "C:\ContentGuideExtractor\Repository",
+                                               "C:\ContentGuideExtractor\Output", "C:\ContentGuideExtractor\ContentGuideExtract.exe"}
+                   Assert.Equal(expected, saved.Keys.Select(Function(name) CStr(My.Settings(name))))
+                   Assert.Equal(expected, saved.Values.Select(Function(box) box.Text))
+
+                   Dim subPanels As Panel() = {main.pnlQuickSetup, main.pnlRevHistTool, main.pnlContentExtractorSettings}
+                   For Each node As Integer In {1, 2, 0}
+                       main.TreeView1.SelectedNode = main.TreeView1.Nodes(node)
+                       Assert.Equal(main.TreeView1.Nodes(node).Text, main.lblSettingsHeading.Text)
+                       Assert.Equal({subPanels(node)}, subPanels.Where(Function(p) p.Visible))
+                   Next
+               End Sub)
+    End Sub
+
+End Class
