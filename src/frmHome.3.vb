@@ -169,9 +169,6 @@ Partial Public Class frmHome
             .ForeColor = Color.White
             .BackColor = Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(83, Byte), Integer))
             .Image = My.Resources.ExtractorIcon_35_wht
-            ' The Content Guide toolbar button is hidden at startup, so nothing in this method
-            ' lets the user reach the extractor panel.
-            .Visible = False
         End With
 
         With pnlHome

@@ -344,9 +344,10 @@ Partial Public Class frmHome
         On Error Resume Next
 
         Dim Runexe As New Process
-        ' The tool gets the repository path then the output path, separated by one space.
+        ' The tool gets the repository path then the output path, each quoted, so that it passes as
+        ' one argument with its backslashes kept (Mono drops a backslash outside quotes).
         ' ExecFile, CERepLoc and OutLoc are set by btnCreateCE_Click before the worker starts.
-        Runexe.StartInfo = New ProcessStartInfo(modRevHist.ExecFile, CERepLoc & " " & OutLoc)
+        Runexe.StartInfo = New ProcessStartInfo(modRevHist.ExecFile, """" & CERepLoc & """ """ & OutLoc & """")
         Runexe.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
         Runexe.Start()
         ' Blocks the worker thread, not the UI thread, so RunWorkerCompleted fires only after the
