@@ -10,7 +10,7 @@ dotnet build "$root/tests/QuaroNex.Tests" -c Release
 cd "$root/src/bin/Release/net48"
 mkdir -p C:/Bririzo_RevHst/PreviousRelease C:/Bririzo_RevHst/NewBuild C:/Bririzo_RevHst/Output
 cp "$root/stubs/RevisionHistory/bin/Release/net48/RevisionHistory.exe" C:/Bririzo_RevHst/
-mkdir -p C:/ContentGuideExtractor/Repository C:/ContentGuideExtractor/Output
+mkdir -p C:/ContentGuideExtractor/Repository C:/ContentGuideExtractor/Output C:/temp
 cp "$root/stubs/ContentGuideExtract/bin/Release/net48/ContentGuideExtract.exe" C:/ContentGuideExtractor/
 ln -sfn "$PWD/C:/Bririzo_RevHst" /Bririzo_RevHst
 ln -sfn "$PWD/C:/ContentGuideExtractor" /ContentGuideExtractor

@@ -48,7 +48,7 @@ Public Class ContentExtractorTests
                        main.txtCEOutputLoc.Text = output
                        main.txtPathtoCEExec.Text = Tool
                        missing.Key.Text = ""
-                       Dim captions As List(Of String) = UI.AnswerMessageBoxes(DialogResult.No, Sub() main.btnCreateCE.PerformClick())
+                       Dim captions As List(Of String) = UI.AnswerDialogs(DialogResult.No, Sub() main.btnCreateCE.PerformClick())
                        Assert.Equal({missing.Value}, captions)
                        Assert.False(main.BackgroundWorker3.IsBusy)
                        Assert.False(main.pnlWaitCE.Visible)
@@ -57,7 +57,7 @@ Public Class ContentExtractorTests
 
                    ' Yes to the offer opens Settings on Quick Setup.
                    main.txtCEReposLoc.Text = ""
-                   UI.AnswerMessageBoxes(DialogResult.Yes, Sub() main.btnCreateCE.PerformClick())
+                   UI.AnswerDialogs(DialogResult.Yes, Sub() main.btnCreateCE.PerformClick())
                    Assert.True(main.pnlSettings.Visible)
                    Assert.Same(main.TreeView1.Nodes(0), main.TreeView1.SelectedNode)
                    Assert.True(main.pnlQuickSetup.Visible)

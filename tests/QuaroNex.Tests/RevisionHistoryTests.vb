@@ -61,7 +61,7 @@ Public Class RevisionHistoryTests
                        main.dudYear.Text = "2018"
                        My.Settings.PathToExecutable = Tool
                        missing.Value.Invoke()
-                       Dim captions As List(Of String) = UI.AnswerMessageBoxes(DialogResult.OK, Sub() main.btnCreateRevisionHistory.PerformClick())
+                       Dim captions As List(Of String) = UI.AnswerDialogs(DialogResult.OK, Sub() main.btnCreateRevisionHistory.PerformClick())
                        Assert.Equal({missing.Key}, captions)
                        Assert.False(main.pnlWait.Visible)
                        Assert.False(main.BackgroundWorker1.IsBusy)

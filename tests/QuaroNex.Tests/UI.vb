@@ -50,16 +50,20 @@ Friend Module UI
     End Sub
 
     ''' <summary>
-    ''' Runs the body and answers each message box that opens meanwhile; gives back their captions.
+    ''' Runs the body and answers each dialog that opens meanwhile; gives back their captions.
     ''' </summary>
-    Function AnswerMessageBoxes(ByVal answer As DialogResult, ByVal body As Action) As List(Of String)
+    Function AnswerDialogs(ByVal answer As DialogResult, ByVal body As Action) As List(Of String)
         Dim captions As New List(Of String)
         Dim answered As New HashSet(Of Form)
         Using watcher As New System.Windows.Forms.Timer With {.Interval = 50}
             AddHandler watcher.Tick, Sub()
                                          For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                             If box.GetType().Name = "MessageBoxForm" AndAlso answered.Add(box) Then
+                                             If box.Modal AndAlso answered.Add(box) Then
                                                  captions.Add(box.Text)
+                                                 ' A folder dialog: its first folder is the one chosen.
+                                                 For Each tree As TreeView In Descendants(box).OfType(Of TreeView)()
+                                                     tree.SelectedNode = tree.Nodes(0)
+                                                 Next
                                                  box.DialogResult = answer
                                              End If
                                          Next
@@ -68,6 +72,15 @@ Friend Module UI
             body()
         End Using
         Return captions
+    End Function
+
+    Private Iterator Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
+        For Each child As Control In parent.Controls
+            Yield child
+            For Each below As Control In Descendants(child)
+                Yield below
+            Next
+        Next
     End Function
 
     ''' <summary>A new, empty folder.</summary>
