@@ -31,6 +31,9 @@ Public Class dlgSettings
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelLocSettings.Click
+        ' A section that is not there (nothing saved yet, or deleted before) raises an error; the
+        ' boxes and fields are cleared all the same.
+        On Error Resume Next
         ' Only the Paths section is removed. The three boxes are cleared so the dialog matches the
         ' registry.
         DeleteSetting("TALLENEX Revision History Creator", "Paths")
@@ -44,6 +47,9 @@ Public Class dlgSettings
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelDocSettings.Click
+        ' A section that is not there (nothing saved yet, or deleted before) raises an error; the
+        ' boxes and fields are cleared all the same.
+        On Error Resume Next
         DeleteSetting("TALLENEX Revision History Creator", "Document Details")
         ' The home form's fields are reset to their prompt text to match the deleted Document
         ' Details section.
@@ -234,6 +240,9 @@ Public Class dlgSettings
 
 
     Private Sub btnDeleteAllSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteAllSettings.Click
+        ' A section that is not there (nothing saved yet, or deleted before) raises an error; the
+        ' boxes and fields are cleared all the same.
+        On Error Resume Next
         ' With only the application name given, DeleteSetting removes every section under that
         ' key, both Paths and Document Details. Keys saved under "TALLENEX Content Guide Extractor"
         ' are a separate application key.
