@@ -143,11 +143,10 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Public ReadOnly Property Columns(Optional ByVal Index As Object = Nothing) As Range
+        ''' <summary>Columns such as "A:M".</summary>
+        Public ReadOnly Property Columns(ByVal Index As Object) As Range
             Get
-                If Index Is Nothing Then Return New Range(Me, 1, 1, LastRow, LastColumn)
-                If TypeOf Index Is String Then Return Range(Index)
-                Return New Range(Me, 1, CInt(Index), LastRow, CInt(Index))
+                Return Range(Index)
             End Get
         End Property
 
@@ -159,10 +158,7 @@ Namespace Microsoft.Office.Interop.Excel
         End Property
 
         ''' <summary>Setting it to False ends the filter and shows every row again.</summary>
-        Public Property AutoFilterMode As Boolean
-            Get
-                Return Grid.Any(Function(r) r.Hidden)
-            End Get
+        Public WriteOnly Property AutoFilterMode As Boolean
             Set(ByVal value As Boolean)
                 If Not value Then Grid.ForEach(Sub(r) r.Hidden = False)
             End Set

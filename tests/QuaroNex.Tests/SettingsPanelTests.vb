@@ -31,4 +31,26 @@ Public Class SettingsPanelTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub EachBrowseButtonSavesItsOwnFolder()
+        UI.Run(Sub()
+                   Dim main As frmHome = UI.Home()
+                   UI.Click(main.lblSettings)
+                   main.TreeView1.SelectedNode = main.TreeView1.Nodes(1)
+                   Dim browse As New Dictionary(Of Button, String) From {
+                       {main.btnBrowsePrevLoc, "PathToPreviousRepository"}, {main.btnBrowseNewLoc, "PathToNewRepository"}, {main.btnBrowseOutLoc, "PathToOutput"}}
+                   For Each button In browse
+                       For Each name As String In browse.Values
+                           My.Settings(name) = "unchanged"
+                       Next
+                       UI.AnswerDialogs(DialogResult.OK, Sub() button.Key.PerformClick())
+                       Dim picked As String = main.FolderBrowserDialog1.SelectedPath
+                       Assert.NotEqual("unchanged", picked)
+                       For Each name As String In browse.Values
+                           Assert.Equal(If(name = button.Value, picked, "unchanged"), CStr(My.Settings(name)))
+                       Next
+                   Next
+               End Sub)
+    End Sub
+
 End Class
