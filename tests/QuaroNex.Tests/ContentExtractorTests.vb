@@ -8,14 +8,10 @@ Public Class ContentExtractorTests
     <Fact>
     Public Sub CreateExtractsTheContentGuideOfTheRepository()
         UI.Run(Sub()
-                   ' Quick Setup's folders are below the working folder under Mono.
-                   Environment.CurrentDirectory = UI.NewFolder()
+                   Dim main As frmHome = UI.HomeAfterQuickSetup()
+                   main.txtPathtoCEExec.Text = Tool
                    UI.Lay("C:/ContentGuideExtractor/Repository", "tasks/install.dita", "install", "concepts/about.dita", "about")
                    UI.Lay("C:/ContentGuideExtractor/Output")
-                   Dim main As frmHome = UI.Home()
-                   UI.Click(main.lblSettings)
-                   main.btnQuickSetup.PerformClick()
-                   main.txtPathtoCEExec.Text = Tool
 
                    main.btnContentGuide.PerformClick()
                    Assert.True(main.pnlContentExtractor.Visible)

@@ -7,18 +7,14 @@ Public Class RevisionHistoryTests
     <Fact>
     Public Sub CreateWritesTheWorkbookOfTheChangedDocuments()
         UI.Run(Sub()
-                   ' Quick Setup's folders are below the working folder under Mono.
-                   Environment.CurrentDirectory = UI.NewFolder()
+                   Dim main As frmHome = UI.HomeAfterQuickSetup()
+                   My.Settings.PathToExecutable = Tool
                    UI.Lay("C:/Bririzo_RevHst/PreviousRelease", "same.dita", "same", "changed.dita", "old", "deleted.dita", "gone")
                    UI.Lay("C:/Bririzo_RevHst/NewBuild", "same.dita", "same", "changed.dita", "new", "topics/added.dita", "new", "twice.dita", "one", "twice.pdf", "one")
                    UI.Lay("C:/Bririzo_RevHst/Output")
                    ' A returning user: the month and year come back from the saved settings.
                    My.Settings.Month = "March"
                    My.Settings.Year = "2018"
-                   Dim main As frmHome = UI.Home()
-                   UI.Click(main.lblSettings)
-                   main.btnQuickSetup.PerformClick()
-                   My.Settings.PathToExecutable = Tool
 
                    main.btnRevisionHistory.PerformClick()
                    main.cboLOB.SelectedItem = "Commercial"

@@ -112,4 +112,16 @@ Friend Module UI
         Application.DoEvents()
         Return My.Forms.frmHome
     End Function
+
+    ''' <summary>
+    ''' A new main window after Settings, Quick Setup, in a new working folder: under Mono, Quick
+    ''' Setup's C:\ folders are below it.
+    ''' </summary>
+    Function HomeAfterQuickSetup() As frmHome
+        Environment.CurrentDirectory = NewFolder()
+        Dim main As frmHome = Home()
+        Click(main.lblSettings)
+        main.btnQuickSetup.PerformClick()
+        Return main
+    End Function
 End Module
