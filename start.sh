@@ -4,6 +4,10 @@
 # are folders below the output folder: those folders and the stand-in tools are laid there first.
 # Mono starts a program at C:\X\Y.exe from /X/Y.exe (it drops the drive letter), so /Bririzo_RevHst
 # and /ContentGuideExtractor are made links to the same folders: this needs write access to /.
+# Mono's File.Exists and Directory.Exists don't see a relative C:\ path, so the two that the program
+# tests stand under their Windows path, written literally: a link of that name to the output folder,
+# and the error log itself, which C:/Bririzo_RevHst/ErrorLog.txt links to. Mono's File.Exists sees a
+# dangling link, so the log's link points the other way: the first error logged creates the file.
 set -e
 root=$(cd "$(dirname "$0")" && pwd)
 dotnet build "$root/tests/QuaroNex.Tests" -c Release
@@ -14,4 +18,6 @@ mkdir -p C:/ContentGuideExtractor/Repository C:/ContentGuideExtractor/Output C:/
 cp "$root/stubs/ContentGuideExtract/bin/Release/net48/ContentGuideExtract.exe" C:/ContentGuideExtractor/
 ln -sfn "$PWD/C:/Bririzo_RevHst" /Bririzo_RevHst
 ln -sfn "$PWD/C:/ContentGuideExtractor" /ContentGuideExtractor
+ln -sfn C:/Bririzo_RevHst/Output 'C:\Bririzo_RevHst\Output'
+ln -sfn '../../C:\Bririzo_RevHst\ErrorLog.txt' C:/Bririzo_RevHst/ErrorLog.txt
 MONO_IOMAP=all exec mono QuaroNex.exe

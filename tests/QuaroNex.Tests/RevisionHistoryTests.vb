@@ -38,6 +38,36 @@ Public Class RevisionHistoryTests
     End Sub
 
     <Fact>
+    Public Sub ASecondCreateReplacesTheFirstWorkbook()
+        UI.Run(Sub()
+                   ' Absolute folders, as the browse buttons save them.
+                   Dim folder As String = UI.NewFolder()
+                   My.Settings.PathToPreviousRepository = Path.Combine(folder, "PreviousRelease")
+                   My.Settings.PathToNewRepository = Path.Combine(folder, "NewBuild")
+                   My.Settings.PathToOutput = Path.Combine(folder, "Output")
+                   My.Settings.PathToExecutable = Tool
+                   UI.Lay(My.Settings.PathToPreviousRepository, "changed.dita", "old")
+                   UI.Lay(My.Settings.PathToNewRepository, "changed.dita", "new")
+                   UI.Lay(My.Settings.PathToOutput)
+                   Dim main As frmHome = UI.Home()
+                   main.btnRevisionHistory.PerformClick()
+                   main.cboLOB.SelectedItem = "Mortgage"
+                   main.txtRevLevel.Text = "2026.12.1"
+                   main.dudMonth.Text = "March"
+                   main.dudYear.Text = "2017"
+                   For Each added As String In {"first.dita", "second.dita"}
+                       UI.Lay(My.Settings.PathToNewRepository, added, "new")
+                       main.btnCreateRevisionHistory.PerformClick()
+                       UI.PumpUntil(Function() main.btnOpenSpreadsheet.Visible)
+                   Next
+
+                   Dim workbook As String = Directory.GetFiles(My.Settings.PathToOutput).Single()
+                   Assert.Equal("Expere Knowledge Base Document Revision History-Mortgage Edition (2026.12.1).xls", Path.GetFileName(workbook))
+                   Assert.Equal({"changed", "first", "second"}, File.ReadAllLines(workbook).Skip(2).Select(Function(l) l.Split(ControlChars.Tab)(1)))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CreateStartsNothingWhileAFieldIsMissing()
         UI.Run(Sub()
                    Dim output As String = UI.NewFolder()
