@@ -34,12 +34,13 @@ Public Class dlgSettings
         ' A section that is not there (nothing saved yet, or deleted before) raises an error; the
         ' boxes and fields are cleared all the same.
         On Error Resume Next
-        ' Only the Paths section is removed. The three boxes are cleared so the dialog matches the
+        ' Only the Paths section is removed. Its four boxes are cleared so the dialog matches the
         ' registry.
         DeleteSetting("TALLENEX Revision History Creator", "Paths")
         txtPrevLoc.Text = ""
         txtNewLoc.Text = ""
         txtOutLoc.Text = ""
+        txtPathToExec.Text = ""
         With txtRegistryStatus
             .Text = "Path Settings deleted!"
             .Visible = True
@@ -175,6 +176,17 @@ Public Class dlgSettings
         'Set title bar
         Me.Text = System.Windows.Forms.Application.ProductName & " Settings"
 
+        ' GetSetting returns the "" default when the key is missing, so a fresh machine shows
+        ' empty boxes instead of raising an error. The saved paths are loaded first, so that the
+        ' variables and commands below are built from them.
+        txtPrevLoc.Text = GetSetting("TALLENEX Revision History Creator", "Paths", "Previous Repository", "")
+        txtNewLoc.Text = GetSetting("TALLENEX Revision History Creator", "Paths", "New Repository", "")
+        txtOutLoc.Text = GetSetting("TALLENEX Revision History Creator", "Paths", "Output", "")
+        txtPathToExec.Text = GetSetting("TALLENEX Revision History Creator", "Paths", "Executable", "")
+        txtCEReposLoc.Text = GetSetting("TALLENEX Content Guide Extractor", "Paths", "Repository", "")
+        txtCEOutputLoc.Text = GetSetting("TALLENEX Content Guide Extractor", "Paths", "Output", "")
+        txtPathtoCEExec.Text = GetSetting("TALLENEX Content Guide Extractor", "Paths", "Executable", "")
+
         'Initialize Variables
         ExecFile = txtPathToExec.Text
         LOB = frmHome.cboLOB.Text
@@ -187,21 +199,13 @@ Public Class dlgSettings
         OutLoc = txtOutLoc.Text
 
         'Build Command
+        ' Each path is quoted too, so a path containing a space stays one argument.
         txtExecutableCommand.Text = "RevisionHistory.exe " & frmHome.cboLOB.Text & " " & _
                 frmHome.txtRevLevel.Text & " " & Chr(34) & frmHome.dudMonth.Text & " " & _
-                frmHome.dudYear.Text & Chr(34) & " " & txtPrevLoc.Text & " " & txtNewLoc.Text & _
-                " " & txtOutLoc.Text
+                frmHome.dudYear.Text & Chr(34) & " " & Chr(34) & txtPrevLoc.Text & Chr(34) & " " & _
+                Chr(34) & txtNewLoc.Text & Chr(34) & " " & Chr(34) & txtOutLoc.Text & Chr(34)
 
-        ' Arguments are joined with single spaces and paths are not quoted. A path containing a
-        ' space would be split into separate arguments.
-        txtCEExecutableCommand.Text = "ContentGuideExtract.exe " & txtCEReposLoc.Text & " " & txtCEOutputLoc.Text
-
-        ' GetSetting returns the "" default when the key is missing, so a fresh machine shows
-        ' empty boxes instead of raising an error.
-        txtPrevLoc.Text = GetSetting("TALLENEX Revision History Creator", "Paths", "Previous Repository", "")
-        txtNewLoc.Text = GetSetting("TALLENEX Revision History Creator", "Paths", "New Repository", "")
-        txtOutLoc.Text = GetSetting("TALLENEX Revision History Creator", "Paths", "Output", "")
-        txtPathToExec.Text = GetSetting("TALLENEX Revision History Creator", "Paths", "Executable", "")
+        txtCEExecutableCommand.Text = "ContentGuideExtract.exe " & Chr(34) & txtCEReposLoc.Text & Chr(34) & " " & Chr(34) & txtCEOutputLoc.Text & Chr(34)
 
         'set position
         Dim scr As Rectangle = Screen.PrimaryScreen.WorkingArea()
@@ -245,8 +249,9 @@ Public Class dlgSettings
         On Error Resume Next
         ' With only the application name given, DeleteSetting removes every section under that
         ' key, both Paths and Document Details. Keys saved under "TALLENEX Content Guide Extractor"
-        ' are a separate application key.
+        ' are a separate application key, removed by the second call.
         DeleteSetting("TALLENEX Revision History Creator")
+        DeleteSetting("TALLENEX Content Guide Extractor")
         With txtRegistryStatus
             .Text = "All Settings deleted!"
             .Visible = True
@@ -254,6 +259,7 @@ Public Class dlgSettings
         txtPrevLoc.Text = ""
         txtNewLoc.Text = ""
         txtOutLoc.Text = ""
+        txtPathToExec.Text = ""
         txtCEReposLoc.Text = ""
         txtCEOutputLoc.Text = ""
         txtPathtoCEExec.Text = ""

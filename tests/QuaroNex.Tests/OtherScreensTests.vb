@@ -26,6 +26,11 @@ Public Class OtherScreensTests
                        Assert.Equal(path.Key(2), path.Value.Text)
                    Next
                    Assert.Equal("C:\Bririzo_RevHst\RevisionHistory.exe", GetSetting(RevisionHistoryCreator, "Paths", "Executable", ""))
+                   ' A dialog opened later loads the saved paths, then builds its command from them.
+                   Using again As New dlgSettings()
+                       again.Show()
+                       Assert.EndsWith(" ""C:\Bririzo_RevHst\PreviousRelease"" ""C:\Bririzo_RevHst\NewBuild"" ""C:\Bririzo_RevHst\Output""", again.txtExecutableCommand.Text)
+                   End Using
 
                    dialog.TreeView1.SelectedNode = dialog.TreeView1.Nodes(3)
                    ' Nothing has saved Document Details: there is nothing to delete, and that is no error.
