@@ -426,9 +426,9 @@ Public Class Form1
     Private Sub BackgroundWorker2_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
         'Open Content Guide Extractor with input arguments
         Dim UseCE As New Process()
-        ' RepLoc and OutLoc reach the tool as one space-joined argument string with no quotes, so
-        ' a path holding a space arrives as more than two arguments.
-        Dim UseCEStartInfo As New ProcessStartInfo(ExecFile, RepLoc & " " & OutLoc)
+        ' RepLoc and OutLoc are each quoted, so a path holding a space still arrives as one
+        ' argument.
+        Dim UseCEStartInfo As New ProcessStartInfo(ExecFile, """" & RepLoc & """ """ & OutLoc & """")
         UseCE.StartInfo = UseCEStartInfo
         ' This is set after the assignment above and still applies, since StartInfo holds this
         ' same object.

@@ -270,15 +270,15 @@ Partial Public Class frmHome
             txtNewLoc.Text = My.Settings.PathToNewRepository
             txtOutLoc.Text = My.Settings.PathToOutput
             txtPathToExec.Text = My.Settings.PathToExecutable
-            ' Month and year are wrapped in quotes so they pass as one argument. For example,
-            ' Commercial, 2012.4.4, March and 2018 give: RevisionHistory.exe Commercial 2012.4.4
-            ' "March 2018" followed by the three paths.
-            txtExecutableCommand.Text = "RevisionHistory.exe " + LOB + " " + RevLevel + " """ + RevMonth + " " + RevYear + """ " + txtPrevLoc.Text + " " + txtNewLoc.Text + " " + txtOutLoc.Text
+            ' Month and year are wrapped in quotes so they pass as one argument, and so is each path,
+            ' which may hold a space. For example, Commercial, 2012.4.4, March and 2018 give:
+            ' RevisionHistory.exe Commercial 2012.4.4 "March 2018" followed by the three quoted paths.
+            txtExecutableCommand.Text = "RevisionHistory.exe " + LOB + " " + RevLevel + " """ + RevMonth + " " + RevYear + """ """ + txtPrevLoc.Text + """ """ + txtNewLoc.Text + """ """ + txtOutLoc.Text + """"
 
             txtCEReposLoc.Text = My.Settings.PathToCERepository
             txtCEOutputLoc.Text = My.Settings.PathToCEOutputLocation
             txtPathtoCEExec.Text = My.Settings.PathToCEExecutable
-            txtCEExecutableCommand.Text = "ContentGuideExtract.exe " + txtCEReposLoc.Text + " " + txtCEOutputLoc.Text
+            txtCEExecutableCommand.Text = "ContentGuideExtract.exe """ + txtCEReposLoc.Text + """ """ + txtCEOutputLoc.Text + """"
         End With
 
         ' Place the form at the center of the screen.

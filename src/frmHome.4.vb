@@ -294,11 +294,11 @@ L0:
         txtOutLoc.Text = My.Settings.PathToOutput
         txtPathToExec.Text = My.Settings.PathToExecutable
         ' This is a preview only, built from saved settings in the same argument order the worker
-        ' uses. It takes the month and year from RevMonth and RevYear, so it can differ from the
-        ' date the worker actually passes.
-        txtExecutableCommand.Text = "RevisionHistory.exe " & LOB & " " & RevLevel & " " & """" & RevMonth & " " & RevYear & """" & " " & txtPrevLoc.Text & " " & txtNewLoc.Text & " " & txtOutLoc.Text
+        ' uses, with the paths quoted as the worker quotes them. It takes the month and year from
+        ' RevMonth and RevYear, so it can differ from the date the worker actually passes.
+        txtExecutableCommand.Text = "RevisionHistory.exe " & LOB & " " & RevLevel & " " & """" & RevMonth & " " & RevYear & """" & " """ & txtPrevLoc.Text & """ """ & txtNewLoc.Text & """ """ & txtOutLoc.Text & """"
 
-        txtCEExecutableCommand.Text = "ContentGuideExtract.exe " & txtCEReposLoc.Text & " " & txtCEOutputLoc.Text
+        txtCEExecutableCommand.Text = "ContentGuideExtract.exe """ & txtCEReposLoc.Text & """ """ & txtCEOutputLoc.Text & """"
 
 
         picCheckforVersion.Visible = False

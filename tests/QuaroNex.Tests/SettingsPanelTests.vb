@@ -3,8 +3,17 @@ Public Class SettingsPanelTests
     <Fact>
     Public Sub QuickSetupSavesAndShowsTheRecommendedPaths()
         UI.Run(Sub()
+                   ' A saved path with a space stays one argument of the commands shown, on start and in Settings.
+                   My.Settings.PathToPreviousRepository = "C:\Previous Release"
+                   My.Settings.PathToCERepository = "C:\Content Guide"
                    Dim main As frmHome = UI.Home()
+                   Dim quoted As Action = Sub()
+                                              Assert.Contains(" ""C:\Previous Release"" ", main.txtExecutableCommand.Text)
+                                              Assert.StartsWith("ContentGuideExtract.exe ""C:\Content Guide"" ", main.txtCEExecutableCommand.Text)
+                                          End Sub
+                   quoted()
                    UI.Click(main.lblSettings)
+                   quoted()
                    Assert.True(main.pnlSettings.Visible)
                    Assert.True(main.pnlSidebarSettings.Visible)
                    Assert.True(main.pnlQuickSetup.Visible)
