@@ -106,7 +106,6 @@ Partial Public Class frmHome
 
     Private Sub btnCreateRevisionHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreateRevisionHistory.Click
         On Error GoTo L0
-        Me.Cursor = Cursors.WaitCursor
 
         picSuccess.Visible = False
         btnOpenSpreadsheet.Visible = False
@@ -153,6 +152,7 @@ Partial Public Class frmHome
         End If
 
         ' --- Wait Notification --- '
+        Me.Cursor = Cursors.WaitCursor
         pnlWait.Visible = True
         PictureBox1.Visible = True
         lblWait.Text = "Please wait... Compiling data and creating spreadsheet..."
@@ -205,6 +205,7 @@ L0:
         ' This blocks only the worker thread. RunWorkerCompleted, and so the formatting step, does
         ' not start until the external program has exited.
         RevHistApp.WaitForExit()
+        RevHistApp.Dispose()
         Exit Sub
 
 
@@ -215,7 +216,9 @@ L0:
         Dim strAppPath As String = String.Format("C:\Bririzo_RevHst\ErrorLog.txt", DateTime.Today.ToString("dd-MMM-yyyy"))
         File.AppendAllText(strAppPath, String.Format("Error Message in BackgroundWorker1  Occured at-- {0}{1}", _
         Date.Now, Environment.NewLine + "  - " & funcErr + Environment.NewLine))
-        Resume Next
+        ' The error ends the run, and reaches RunWorkerCompleted, so that no workbook is formatted
+        ' after a run that failed.
+        Throw Err.GetException()
 
 
     End Sub
@@ -401,6 +404,11 @@ L0:
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        ' A run that failed wrote no workbook: it ends as a failed formatting step does.
+        If e.Error IsNot Nothing Then
+            BackgroundWorker2_RunWorkerCompleted(sender, e)
+            Exit Sub
+        End If
         lblWait.Text = "Please wait... Data compilation complete... Parsing and formatting workbook..."
 
         ' --- Start Background Worker to Format Spreadsheet --- '

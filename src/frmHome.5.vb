@@ -7,8 +7,8 @@ Partial Public Class frmHome
     Inherits System.Windows.Forms.Form
 
     Private Sub BackgroundWorker2_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
-        ' Every failing statement is logged here, and Resume Next then carries on with the
-        ' statement after the one that failed.
+        ' The first failing statement is logged here, and ends the run: each step works on what the
+        ' steps before it made.
         On Error GoTo Err
 
         Dim LOBpath As String
@@ -22,8 +22,10 @@ Partial Public Class frmHome
         Dim OutputFileName As String
 
         OutputFileName = lblFilename.Text
-        If System.IO.File.Exists(OutputFileName) Then
-            System.IO.File.Delete(OutputFileName)
+        ' A workbook of that name left by an earlier run is looked for in LOBpath, where the rename
+        ' below puts the new one.
+        If System.IO.File.Exists(LOBpath & "\" & OutputFileName) Then
+            System.IO.File.Delete(LOBpath & "\" & OutputFileName)
         End If
 
 
@@ -64,96 +66,97 @@ Partial Public Class frmHome
             .Rows(1).Insert()
 
 
-            ' The thirteen headings line up with the sorted columns A to M.
+            ' The thirteen headings line up with the sorted columns A to M. Excel takes a colour as
+            ' an OLE colour number, which ColorTranslator.ToOle gives.
             .Cells(1, 1).value = "Document Display Name"
-            .Cells(1, 1).Interior.Color = Color.DarkGray
+            .Cells(1, 1).Interior.Color = ColorTranslator.ToOle(Color.DarkGray)
             .Cells(1, 1).Font.Name = "Trebuchet MS"
             .Cells(1, 1).Font.Size = 10
-            .Cells(1, 1).Font.Color = Color.White
+            .Cells(1, 1).Font.Color = ColorTranslator.ToOle(Color.White)
             .Cells(1, 1).Font.Bold = True
             .Cells(1, 1).HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
             .Cells(1, 2).value = "Document ID"
-            .Cells(1, 2).Interior.Color = Color.DarkGray
+            .Cells(1, 2).Interior.Color = ColorTranslator.ToOle(Color.DarkGray)
             .Cells(1, 2).Font.Name = "Trebuchet MS"
             .Cells(1, 2).Font.Size = 10
-            .Cells(1, 2).Font.Color = Color.White
+            .Cells(1, 2).Font.Color = ColorTranslator.ToOle(Color.White)
             .Cells(1, 2).Font.Bold = True
             .Cells(1, 2).HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
             .Cells(1, 3).value = "Release Date"
-            .Cells(1, 3).Interior.Color = Color.DarkGray
+            .Cells(1, 3).Interior.Color = ColorTranslator.ToOle(Color.DarkGray)
             .Cells(1, 3).Font.Name = "Trebuchet MS"
             .Cells(1, 3).Font.Size = 10
-            .Cells(1, 3).Font.Color = Color.White
+            .Cells(1, 3).Font.Color = ColorTranslator.ToOle(Color.White)
             .Cells(1, 3).Font.Bold = True
             .Cells(1, 3).HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
             .Cells(1, 4).value = "Jurisdiction"
-            .Cells(1, 4).Interior.Color = Color.DarkGray
+            .Cells(1, 4).Interior.Color = ColorTranslator.ToOle(Color.DarkGray)
             .Cells(1, 4).Font.Name = "Trebuchet MS"
             .Cells(1, 4).Font.Size = 10
-            .Cells(1, 4).Font.Color = Color.White
+            .Cells(1, 4).Font.Color = ColorTranslator.ToOle(Color.White)
             .Cells(1, 4).Font.Bold = True
             .Cells(1, 4).HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
             .Cells(1, 5).value = "Service Request"
-            .Cells(1, 5).Interior.Color = Color.DarkGray
+            .Cells(1, 5).Interior.Color = ColorTranslator.ToOle(Color.DarkGray)
             .Cells(1, 5).Font.Name = "Trebuchet MS"
             .Cells(1, 5).Font.Size = 10
-            .Cells(1, 5).Font.Color = Color.White
+            .Cells(1, 5).Font.Color = ColorTranslator.ToOle(Color.White)
             .Cells(1, 5).Font.Bold = True
             .Cells(1, 5).HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
             .Cells(1, 6).value = "File Type"
-            .Cells(1, 6).Interior.Color = Color.DarkGray
+            .Cells(1, 6).Interior.Color = ColorTranslator.ToOle(Color.DarkGray)
             .Cells(1, 6).Font.Name = "Trebuchet MS"
             .Cells(1, 6).Font.Size = 10
-            .Cells(1, 6).Font.Color = Color.White
+            .Cells(1, 6).Font.Color = ColorTranslator.ToOle(Color.White)
             .Cells(1, 6).Font.Bold = True
             .Cells(1, 6).HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
             .Cells(1, 7).value = "Type of Change"
-            .Cells(1, 7).Interior.Color = Color.DarkGray
+            .Cells(1, 7).Interior.Color = ColorTranslator.ToOle(Color.DarkGray)
             .Cells(1, 7).Font.Name = "Trebuchet MS"
             .Cells(1, 7).Font.Size = 10
-            .Cells(1, 7).Font.Color = Color.White
+            .Cells(1, 7).Font.Color = ColorTranslator.ToOle(Color.White)
             .Cells(1, 7).Font.Bold = True
             .Cells(1, 7).HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
             .Cells(1, 8).value = "Description"
-            .Cells(1, 8).Interior.Color = Color.DarkGray
+            .Cells(1, 8).Interior.Color = ColorTranslator.ToOle(Color.DarkGray)
             .Cells(1, 8).Font.Name = "Trebuchet MS"
             .Cells(1, 8).Font.Size = 10
-            .Cells(1, 8).Font.Color = Color.White
+            .Cells(1, 8).Font.Color = ColorTranslator.ToOle(Color.White)
             .Cells(1, 8).Font.Bold = True
             .Cells(1, 8).HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
             .Cells(1, 9).value = "Mandatory Change (Y/N)"
-            .Cells(1, 9).Interior.Color = Color.DarkGray
+            .Cells(1, 9).Interior.Color = ColorTranslator.ToOle(Color.DarkGray)
             .Cells(1, 9).Font.Name = "Trebuchet MS"
             .Cells(1, 9).Font.Size = 10
-            .Cells(1, 9).Font.Color = Color.White
+            .Cells(1, 9).Font.Color = ColorTranslator.ToOle(Color.White)
             .Cells(1, 9).Font.Bold = True
             .Cells(1, 9).HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
             .Cells(1, 10).value = "Effective Date"
-            .Cells(1, 10).Interior.Color = Color.DarkGray
+            .Cells(1, 10).Interior.Color = ColorTranslator.ToOle(Color.DarkGray)
             .Cells(1, 10).Font.Name = "Trebuchet MS"
             .Cells(1, 10).Font.Size = 10
-            .Cells(1, 10).Font.Color = Color.White
+            .Cells(1, 10).Font.Color = ColorTranslator.ToOle(Color.White)
             .Cells(1, 10).Font.Bold = True
             .Cells(1, 10).HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
             .Cells(1, 11).value = "Mandatory Change Description"
-            .Cells(1, 11).Interior.Color = Color.DarkGray
+            .Cells(1, 11).Interior.Color = ColorTranslator.ToOle(Color.DarkGray)
             .Cells(1, 11).Font.Name = "Trebuchet MS"
             .Cells(1, 11).Font.Size = 10
-            .Cells(1, 11).Font.Color = Color.White
+            .Cells(1, 11).Font.Color = ColorTranslator.ToOle(Color.White)
             .Cells(1, 11).Font.Bold = True
             .Cells(1, 11).HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
             .Cells(1, 12).value = "Non-Mandatory Change Description"
-            .Cells(1, 12).Interior.Color = Color.DarkGray
+            .Cells(1, 12).Interior.Color = ColorTranslator.ToOle(Color.DarkGray)
             .Cells(1, 12).Font.Name = "Trebuchet MS"
             .Cells(1, 12).Font.Size = 10
-            .Cells(1, 12).Font.Color = Color.White
+            .Cells(1, 12).Font.Color = ColorTranslator.ToOle(Color.White)
             .Cells(1, 12).Font.Bold = True
             .Cells(1, 12).HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
             .Cells(1, 13).value = "Reason for Change"
-            .Cells(1, 13).Interior.Color = Color.DarkGray
+            .Cells(1, 13).Interior.Color = ColorTranslator.ToOle(Color.DarkGray)
             .Cells(1, 13).Font.Name = "Trebuchet MS"
             .Cells(1, 13).Font.Size = 10
-            .Cells(1, 13).Font.Color = Color.White
+            .Cells(1, 13).Font.Color = ColorTranslator.ToOle(Color.White)
             .Cells(1, 13).Font.Bold = True
             .Cells(1, 13).HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
 
@@ -196,7 +199,12 @@ Err:
         ' Each entry is the header line with the current time, then "number:  description" on its
         ' own line.
         IO.File.AppendAllText(logFile, String.Format("Error Message in BackgroundWorker2  Occured at-- {0}{1}", System.DateTime.Now, String.Format("{0}  - {1}{0}", Environment.NewLine, LogMessage)))
-        Resume Next
+        ' Excel, once started, is closed without saving, and the error reaches RunWorkerCompleted.
+        If AppExl IsNot Nothing Then
+            AppExl.DisplayAlerts = False
+            AppExl.Quit()
+        End If
+        Throw Err.GetException()
 
     End Sub 'BackgroundWorker2
 

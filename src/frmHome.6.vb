@@ -8,7 +8,13 @@ Partial Public Class frmHome
     Private Sub BackgroundWorker2_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
 
         ' Runs on the UI thread after the worker finishes, so it can safely update controls and
-        ' re-enable the create button.
+        ' re-enable the create button. A step that failed ended the run; its error is in the log.
+        If e.Error IsNot Nothing Then
+            lblWait.Text = "Your Revision History workbook was not created. See the Error Log in Settings."
+            PictureBox1.Visible = False
+            btnCreateRevisionHistory.Enabled = True
+            Exit Sub
+        End If
         lblWait.Text = "Success! Your Revision History workbook is created!"
         picSuccess.Visible = True
         PictureBox1.Visible = False

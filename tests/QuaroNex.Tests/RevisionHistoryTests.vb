@@ -55,15 +55,45 @@ Public Class RevisionHistoryTests
                    main.txtRevLevel.Text = "2026.12.1"
                    main.dudMonth.Text = "March"
                    main.dudYear.Text = "2017"
-                   For Each added As String In {"first.dita", "second.dita"}
+                   For Each added As String In {"first.dita", "second.dita", "third.dita"}
+                       ' Before the third, a folder typed into the Output box, not browsed: Create empties
+                       ' that one, and the earlier workbook, left in the saved one, is replaced there.
+                       If added = "third.dita" Then main.txtOutLoc.Text = UI.NewFolder()
                        UI.Lay(My.Settings.PathToNewRepository, added, "new")
                        main.btnCreateRevisionHistory.PerformClick()
-                       UI.PumpUntil(Function() main.btnOpenSpreadsheet.Visible)
+                       UI.PumpUntil(Function() main.btnCreateRevisionHistory.Enabled)
                    Next
 
                    Dim workbook As String = Directory.GetFiles(My.Settings.PathToOutput).Single()
                    Assert.Equal("Expere Knowledge Base Document Revision History-Mortgage Edition (2026.12.1).xls", Path.GetFileName(workbook))
-                   Assert.Equal({"changed", "first", "second"}, File.ReadAllLines(workbook).Skip(2).Select(Function(l) l.Split(ControlChars.Tab)(1)))
+                   Assert.Equal({"changed", "first", "second", "third"}, File.ReadAllLines(workbook).Skip(2).Select(Function(l) l.Split(ControlChars.Tab)(1)))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ACreateThatFailsSaysSo()
+        UI.Run(Sub()
+                   Dim main As frmHome = UI.HomeAfterQuickSetup()
+                   UI.Lay("C:/Bririzo_RevHst/NewBuild", "added.dita", "new")
+                   UI.Lay("C:/Bririzo_RevHst/Output")
+                   main.btnRevisionHistory.PerformClick()
+                   main.cboLOB.SelectedItem = "Deposit"
+                   main.txtRevLevel.Text = "2026.1.1"
+                   main.dudMonth.Text = "March"
+                   main.dudYear.Text = "2018"
+                   ' RevisionHistory.exe is not where the setting says; then it is, but with no previous
+                   ' repository to compare it writes no workbook, and the formatting step fails.
+                   For Each executable As String In {Path.Combine(UI.NewFolder(), "RevisionHistory.exe"), Tool}
+                       My.Settings.PathToExecutable = executable
+                       main.btnCreateRevisionHistory.PerformClick()
+                       UI.PumpUntil(Function() main.btnCreateRevisionHistory.Enabled)
+                       Assert.StartsWith("Your Revision History workbook was not created.", main.lblWait.Text)
+                       Assert.False(main.btnOpenSpreadsheet.Visible)
+                   Next
+                   Assert.Empty(Directory.GetFiles("C:/Bririzo_RevHst/Output"))
+                   ' Each run ended at its first error, the one logged: the tool's start, then the rename.
+                   Assert.Equal({"BackgroundWorker1", "BackgroundWorker2"}, File.ReadAllLines("C:/Bririzo_RevHst/ErrorLog.txt").
+                                Where(Function(l) l.StartsWith("Error")).Select(Function(l) l.Split(" "c)(3)))
                End Sub)
     End Sub
 
