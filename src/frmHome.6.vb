@@ -359,6 +359,10 @@ Partial Public Class frmHome
         ' Blocks the worker thread, not the UI thread, so RunWorkerCompleted fires only after the
         ' tool has exited.
         Runexe.WaitForExit()
+        ' The tool did its work if it started and ended with exit code 0; RunWorkerCompleted says
+        ' which.
+        e.Result = Err.Number = 0 AndAlso Runexe.ExitCode = 0
+        Runexe.Dispose()
 
         ''If there were any errors, display a message.
         If Err.Number <> 0 Then
@@ -371,8 +375,12 @@ Partial Public Class frmHome
 
         ' Runs on the UI thread after DoWork returns. It re-enables the button and restores the
         ' cursor so another extraction can start.
-        lblWaitCE.Text = "Success! Your REQ content has been extracted!"
-        picSuccessCE.Visible = True
+        If e.Result Then
+            lblWaitCE.Text = "Success! Your REQ content has been extracted!"
+        Else
+            lblWaitCE.Text = "Your REQ content was not extracted: ContentGuideExtract.exe failed."
+        End If
+        picSuccessCE.Visible = e.Result
         picWaitCE.Visible = False
         btnCreateCE.Enabled = True
         Me.Cursor = Cursors.Default

@@ -23,6 +23,13 @@ Public Class ContentExtractorTests
                    Dim guide As XDocument = XDocument.Load("C:/ContentGuideExtractor/Output/ContentGuide.xml")
                    Assert.Equal({"concepts/about.dita", "tasks/install.dita"}, guide.Root.Elements("Document").Select(Function(d) d.Attribute("path").Value))
 
+                   ' A repository that is not there: the tool ends with an error code, and no success is shown.
+                   Directory.Delete("C:/ContentGuideExtractor/Repository", True)
+                   main.btnCreateCE.PerformClick()
+                   UI.PumpUntil(Function() main.btnCreateCE.Enabled)
+                   Assert.StartsWith("Your REQ content was not extracted", main.lblWaitCE.Text)
+                   Assert.False(main.picSuccessCE.Visible)
+
                    main.Button3.PerformClick()
                    Assert.Same(main.TreeView1.Nodes(2), main.TreeView1.SelectedNode)
                    Assert.True(main.pnlContentExtractorSettings.Visible)
