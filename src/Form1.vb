@@ -225,8 +225,8 @@ Public Class Form1
 
 
     Private Sub btnOpenContainingFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' Open containing Output Folder
-        If dlgSettings.txtOutLoc.Text <> "" Then
+        ' Open containing Output Folder: the output folder of the tool selected must be defined.
+        If If(DocSelection = "ContentExtract", dlgSettings.txtCEOutputLoc.Text, dlgSettings.txtOutLoc.Text) <> "" Then
             ' Only "RevHist" and "ContentExtract" are ever assigned, and any other value opens
             ' nothing.
             If DocSelection = "RevHist" Then
@@ -436,6 +436,7 @@ Public Class Form1
         UseCE.Start()
         ' This blocks only the worker thread until the tool exits.
         UseCE.WaitForExit()
+        UseCE.Dispose()
 
     End Sub
 

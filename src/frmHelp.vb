@@ -11,7 +11,7 @@ Public Class frmHelp
     Private Sub frmHelp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Lets Escape reach the form even while the rich text box has focus.
         Me.KeyPreview = True
-        ' Relative path, resolved against the current working directory.
-        RichTextBox1.LoadFile("HowTo.rtf")
+        ' HowTo.rtf ships beside the program, so it is read from there, whatever the working folder.
+        RichTextBox1.LoadFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "HowTo.rtf"))
     End Sub
 End Class

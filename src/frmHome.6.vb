@@ -758,6 +758,7 @@ ErrHand:
         Exit Sub
 
 ErrHand:
+        Me.Cursor = Cursors.Default
         Select Case Err.Number
             Case 20
                 Resume Next
