@@ -1,4 +1,0 @@
-Partial Public Class frmHome
-    Inherits System.Windows.Forms.Form
-
-End Class
