@@ -22,9 +22,7 @@ Partial Public Class frmHome
             .Location = New Point(1, 1)
             .Height = 25
             .Width = Me.Width - 2
-            ' Each colour part goes through a Byte conversion, so it must stay within 0 to 255 or
-            ' the conversion throws an OverflowException.
-            .BackColor = Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(83, Byte), Integer))
+            .BackColor = Color.FromArgb(58, 67, 83)
             .BackgroundImage = My.Resources.gears_16x16_8
             .BackgroundImageLayout = ImageLayout.None
         End With
@@ -33,7 +31,7 @@ Partial Public Class frmHome
             .Location = New Point(1, 25)
             .Height = 62
             .Width = Me.Width - 2
-            .BackColor = Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(83, Byte), Integer))
+            .BackColor = Color.FromArgb(58, 67, 83)
         End With
 
         With picTALLENEXLogo
@@ -42,14 +40,14 @@ Partial Public Class frmHome
 
         With lblWK
             .Location = New Point(660, 45)
-            .BackColor = Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(83, Byte), Integer))
+            .BackColor = Color.FromArgb(58, 67, 83)
             .ForeColor = Color.White
         End With
 
         With lblFS
             .Location = New Point(665, 64)
-            .BackColor = Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(83, Byte), Integer))
-            .ForeColor = Color.FromArgb(CType(CType(66, Byte), Integer), CType(CType(104, Byte), Integer), CType(CType(190, Byte), Integer))
+            .BackColor = Color.FromArgb(58, 67, 83)
+            .ForeColor = Color.FromArgb(66, 104, 190)
         End With
 
         With pnlInfo
@@ -59,7 +57,7 @@ Partial Public Class frmHome
         End With
 
         With lblInfoHeading
-            .ForeColor = Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(109, Byte), Integer), CType(CType(30, Byte), Integer))
+            .ForeColor = Color.FromArgb(49, 109, 30)
             .Location = New Point(79, 18)
             .Text = "Welcome to SelvoTix Document Tools"
         End With
@@ -70,7 +68,7 @@ Partial Public Class frmHome
         End With
 
         With StatusStrip1
-            .BackColor = Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(83, Byte), Integer))
+            .BackColor = Color.FromArgb(58, 67, 83)
             ' This pins the status strip to the bottom edge, at 550 minus the strip height, so it
             ' depends on Me.Height already being 550.
             .Location = New Point(1, Me.Height - StatusStrip1.Height)
@@ -119,7 +117,7 @@ Partial Public Class frmHome
             .BackgroundImage = My.Resources.btn_Close
             .BackgroundImageLayout = ImageLayout.Center
             .FlatAppearance.BorderSize = 0
-            .BackColor = Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(83, Byte), Integer))
+            .BackColor = Color.FromArgb(58, 67, 83)
         End With
 
         With btnMinimize
@@ -127,25 +125,25 @@ Partial Public Class frmHome
             .BackgroundImage = My.Resources.btn_Minimize
             .BackgroundImageLayout = ImageLayout.Center
             .FlatAppearance.BorderSize = 0
-            .BackColor = Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(83, Byte), Integer))
+            .BackColor = Color.FromArgb(58, 67, 83)
         End With
 
         ' Set Margin area objects in the title bar...
         With lblSettings
             .Location = New Point(600, 5)
-            .BackColor = Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(83, Byte), Integer))
+            .BackColor = Color.FromArgb(58, 67, 83)
         End With
         picSettingsIcon.Location = New Point(585, 7)
 
         With lblHelp
             .Location = New Point(675, 5)
-            .BackColor = Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(83, Byte), Integer))
+            .BackColor = Color.FromArgb(58, 67, 83)
         End With
         picHelp.Location = New Point(660, 7)
 
         With lblAppTitle
             .ForeColor = Color.White
-            .BackColor = Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(83, Byte), Integer))
+            .BackColor = Color.FromArgb(58, 67, 83)
             .Location = New Point(30, 4)
         End With
 
@@ -153,21 +151,21 @@ Partial Public Class frmHome
         With btnHome
             .Location = New Point(5, 25)
             .ForeColor = Color.White
-            .BackColor = Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(83, Byte), Integer))
+            .BackColor = Color.FromArgb(58, 67, 83)
             .Image = My.Resources.HomeIcon_35_wht
         End With
 
         With btnRevisionHistory
             .Location = New Point(130, 25)
             .ForeColor = Color.White
-            .BackColor = Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(83, Byte), Integer))
+            .BackColor = Color.FromArgb(58, 67, 83)
             .Image = My.Resources.RevHistIcon_35_wht
         End With
 
         With btnContentGuide
             .Location = New Point(255, 25)
             .ForeColor = Color.White
-            .BackColor = Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(83, Byte), Integer))
+            .BackColor = Color.FromArgb(58, 67, 83)
             .Image = My.Resources.ExtractorIcon_35_wht
         End With
 
