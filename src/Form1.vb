@@ -77,8 +77,6 @@ Public Class Form1
 
         End With
 
-        Dim ShowTips As String = False
-
         ' This replaces the designer size. In the designer pnlContentExtractor and pnlTips sit
         ' beyond x = 720, so they come into view only through the Location calls in Load and the
         ' tool buttons.
@@ -163,8 +161,6 @@ Public Class Form1
 
     End Sub
     Private Sub Form1_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LocationChanged
-        Dim x As Integer = Me.Location.X 'Form's Left Location
-        Dim y As Integer = Me.Location.Y 'Form's Top Location
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 

@@ -273,7 +273,6 @@ Public Class dlgSettings
         End With
     End Sub
     Private Sub btnBrowsePrevLoc_Click(sender As System.Object, e As System.EventArgs)
-        Dim strPrevLoc As String = FolderBrowserDialog1.SelectedPath
         Dim strChar As String = " "
 
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -303,7 +302,6 @@ Public Class dlgSettings
     End Sub
 
     Private Sub btnBrowseNewLoc_Click(sender As Object, e As System.EventArgs)
-        Dim strNewLoc As String = FolderBrowserDialog1.SelectedPath
         Dim strChar As String = " "
 
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -323,7 +321,6 @@ Public Class dlgSettings
     End Sub
 
     Private Sub btnBrowseOutLoc_Click(sender As Object, e As System.EventArgs)
-        Dim strOutLoc As String = FolderBrowserDialog1.SelectedPath
         Dim strChar As String = " "
 
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then

@@ -73,11 +73,6 @@ Partial Public Class frmHome
         picSuccessCE.Visible = False
         pnlWaitCE.Visible = False
 
-
-        Dim mypnl As Panel
-        mypnl = pnlRevisionHistory
-
-
         ' The Content Extractor fields are refilled from saved settings each time this view opens.
         cboLOB.Text = My.Settings.LineOfBusiness
         txtRevLevel.Text = My.Settings.RevisionLevel
@@ -190,9 +185,6 @@ Partial Public Class frmHome
 
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then 'A file location was selected
 
-            Dim SelectedFile As String
-
-            SelectedFile = OpenFileDialog1.SafeFileName
             ' FileName holds the full path to the executable, and that full path is what is
             ' stored.
             txtPathToExec.Text = OpenFileDialog1.FileName
@@ -267,9 +259,6 @@ Partial Public Class frmHome
 
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then 'A file location was selected
 
-            Dim SelectedFile As String
-
-            SelectedFile = OpenFileDialog1.SafeFileName
             txtPathtoCEExec.Text = OpenFileDialog1.FileName
             ' Stores the full executable path that btnCreateCE_Click later reads from
             ' txtPathtoCEExec.
@@ -569,15 +558,12 @@ Partial Public Class frmHome
         ' The arguments are passed ByRef, but CheckForNewVersion does not assign to any of them.
         CheckForNewVersion(Application.ProductVersion, SetupFileLocation, VersionFileLocation, TempVersionFileLocation)
 
-        Dim mypnl As Panel
-        mypnl = pnlUpdate
-        With mypnl
+        With pnlUpdate
             .Location = New Point(1, MainPnlTop)
             .Height = 367
             .Visible = True
             .BringToFront()
         End With
-        mypnl = Nothing
 
         SelectSidebar("Update")
         With picGreenIcon

@@ -18,8 +18,6 @@ Partial Public Class frmHome
         picSuccess.Visible = False
         pnlWait.Visible = False
 
-        Dim revpanel As Panel = pnlRevisionHistory
-
         ' Assigning txtRevLevel.Text here raises its TextChanged handler when the value differs,
         ' which saves the same value back to settings.
         cboLOB.Text = My.Settings.LineOfBusiness
@@ -285,7 +283,6 @@ L0:
         lblInfoHeading.Text = "SelvoTix Document Tools Settings"
         lblInfoDesc.Text = "Use Quick Setup to quickly set all registry settings to recommended paths!"
 
-        Dim settingspanel As Panel = pnlSettings
         ' --- Pulling Settings Data --- '
         LOB = My.Settings.LineOfBusiness
         RevLevel = My.Settings.RevisionLevel
