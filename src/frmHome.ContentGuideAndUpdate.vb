@@ -319,9 +319,8 @@ Partial Public Class frmHome
 
         Dim myAnswer As Integer
         myAnswer = MsgBox("It appears that you have not set the paths for all required locations (Previous Repository, New Repository and Output)." & vbCr & vbCr & "Would you like to run Quick Setup?", MsgBoxStyle.YesNo, "Location Path(s) Missing")
-        ' 6 is the Yes answer of a MsgBox. Any other answer closes the prompt without opening
-        ' Settings.
-        If myAnswer = 6 Then
+        ' Any answer but Yes closes the prompt without opening Settings.
+        If myAnswer = vbYes Then
             lblSettings_Click(lblSettings, Nothing)
             ' Node 0 is the first top-level settings node, the one the Quick Setup prompt leads
             ' to.
