@@ -5,8 +5,6 @@ Partial Public Class frmHome
 
     Private Sub frmHome_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim TopSectionHeight As Integer = picHeader.Height + picButtonbar.Height + pnlInfo.Height
-        Dim BottomSectionHeight As Integer = Me.Height - picHeader.Height - picButtonbar.Height - pnlInfo.Height - StatusStrip1.Height
         ' These heights are read before the header and button bar are resized to 25 and 62 below,
         ' so the home panel offset uses the designer heights, not the final ones.
         Dim HeaderHeight As Integer = picHeader.Height + picButtonbar.Height + pnlInfo.Height
