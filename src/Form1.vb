@@ -389,7 +389,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ReleaseNotesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReleaseNotes.Click
+    Private Sub mnuReleaseNotes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReleaseNotes.Click
 
         If WebBrowser1.Visible = True Then
             WebBrowser1.Visible = False

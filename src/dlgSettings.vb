@@ -30,7 +30,7 @@ Public Class dlgSettings
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelLocSettings.Click
+    Private Sub btnDelLocSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelLocSettings.Click
         ' A section that is not there (nothing saved yet, or deleted before) raises an error; the
         ' boxes and fields are cleared all the same.
         On Error Resume Next
@@ -47,7 +47,7 @@ Public Class dlgSettings
         End With
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelDocSettings.Click
+    Private Sub btnDelDocSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelDocSettings.Click
         ' A section that is not there (nothing saved yet, or deleted before) raises an error; the
         ' boxes and fields are cleared all the same.
         On Error Resume Next
@@ -396,7 +396,7 @@ Public Class dlgSettings
         End If
     End Sub
 
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim PathtoCEExec As New OpenFileDialog
         ' The filter only lists files named exactly ContentGuideExtract.exe.
         PathtoCEExec.Filter = "Content Extractor Executable|ContentGuideExtract.exe"
