@@ -73,7 +73,8 @@ Partial Public Class frmHome
         picSuccessCE.Visible = False
         pnlWaitCE.Visible = False
 
-        ' The Content Extractor fields are refilled from saved settings each time this view opens.
+        ' The Revision History fields are refilled from saved settings, as the Revision History
+        ' button does.
         cboLOB.Text = My.Settings.LineOfBusiness
         txtRevLevel.Text = My.Settings.RevisionLevel
         dudMonth.Text = My.Settings.Month
